@@ -29,6 +29,7 @@ Public Class Form3
     End Sub
 
     Private Sub Form3_Closing(ByVal sender As Object, ByVal e As CancelEventArgs) Handles Me.Closing
+        RemoveHandler Me.Closing, AddressOf Form3_Closing
         Application.Exit()
 
     End Sub

@@ -42,4 +42,16 @@ Public Class Form3Tests
             Assert.True(form.Visible)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub ExitAndClosingEndEveryForm()
+        Assert.True(ClickIn(StartTests.StubsDir, "Button21").IsDisposed)
+        Dim form As New INST_MENU.Form3()
+        Dim other As New Form()
+        form.Show()
+        other.Show()
+        form.Close()
+        Assert.True(form.IsDisposed)
+        Assert.True(other.IsDisposed)
+    End Sub
 End Class
