@@ -18,7 +18,7 @@ Public Class Form3Tests
         File.Delete(log)
         ClickIn(StartTests.StubsDir, "Button01").Dispose()
         Dim deadline = Date.Now.AddSeconds(10)
-        Do Until File.Exists(log) OrElse Date.Now > deadline
+        Do Until (File.Exists(log) AndAlso File.ReadAllText(log) <> "") OrElse Date.Now > deadline
             Threading.Thread.Sleep(100)
         Loop
         Assert.Contains("RZ-EC4 driver setup ran", File.ReadAllText(log))
