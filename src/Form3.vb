@@ -11,6 +11,7 @@ Public Class Form3
             ' directory holds the ENG folder.
             Process.Start("ENG\driver\windows\setup.exe")
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Button01.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
@@ -20,6 +21,7 @@ Public Class Form3
             ' Opens through the shell's PDF association; same relative-path rule applies.
             Process.Start("ENG\manual\INE-895A.pdf")
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Button11.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub

@@ -1,14 +1,26 @@
 Public Class Form3Tests
-    Private Shared Function ClickIn(folder As String, buttonName As String) As INST_MENU.Form3
+    ' Clicks the button with folder as current directory; told gets the caption of a message box
+    ' that the click shows, which is closed so that the test goes on.
+    Private Shared Function ClickIn(folder As String, buttonName As String, Optional ByRef told As String = Nothing) As INST_MENU.Form3
         Dim form As New INST_MENU.Form3()
         form.Show()
         Dim before = Environment.CurrentDirectory
         Environment.CurrentDirectory = folder
-        Try
-            CType(form.Controls(buttonName), Button).PerformClick()
-        Finally
-            Environment.CurrentDirectory = before
-        End Try
+        Dim caption As String = Nothing
+        Using dismiss As New Timer With {.Interval = 200, .Enabled = True}
+            AddHandler dismiss.Tick, Sub()
+                                         For Each shown In Application.OpenForms.OfType(Of Form)().Where(Function(f) f IsNot form).ToList()
+                                             caption = shown.Text
+                                             shown.Close()
+                                         Next
+                                     End Sub
+            Try
+                CType(form.Controls(buttonName), Button).PerformClick()
+            Finally
+                Environment.CurrentDirectory = before
+            End Try
+        End Using
+        told = caption
         Return form
     End Function
 
@@ -24,11 +36,16 @@ Public Class Form3Tests
         Assert.Contains("RZ-EC4 driver setup ran", File.ReadAllText(log))
     End Sub
 
-    <Fact>
-    Public Sub DriverButtonWithoutDiscFolderDoesNothing()
+    <Theory>
+    <InlineData("Button01")>
+    <InlineData("Button11")>
+    Public Sub ButtonWithoutDiscFolderTellsUser(buttonName As String)
         Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())).FullName
         Try
-            ClickIn(folder, "Button01").Dispose()
+            Dim told As String = Nothing
+            Using form = ClickIn(folder, buttonName, told)
+                Assert.Equal(form.Controls(buttonName).Text, told)
+            End Using
             Threading.Thread.Sleep(1000)
             Assert.False(File.Exists(Path.Combine(folder, "setup.log")))
         Finally
